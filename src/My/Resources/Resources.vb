@@ -1,0 +1,5 @@
+Namespace My.Resources
+    Partial Friend Module Resources
+
+    End Module
+End Namespace
