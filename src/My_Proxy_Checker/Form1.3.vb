@@ -2,7 +2,7 @@ Imports System.Text.RegularExpressions
 Imports Leaf.xNet
 Namespace My_Proxy_Checker
 
-    Friend NotInheritable Class Form1
+    Partial Public NotInheritable Class Form1
 
         ''' <summary>
         ''' Printable ASCII other than the backslash is copied unchanged, and everything else
@@ -64,7 +64,7 @@ Namespace My_Proxy_Checker
                 request.Proxy = ProxyClient.Parse(ProxyType.HTTP, ip & ":" & port)
                 Dim responseLog As String = request.Get("https://httpbin.org/get?show_env=1").ToString()
 
-                SyncLock currentWorking
+                SyncLock proxiesList
                     ' Keyed by address and port, so checking the same proxy again replaces its
                     ' entry instead of adding one.
                     proxiesList(ip & ":" & port) = ip & ":" & port & vbCrLf
@@ -72,7 +72,7 @@ Namespace My_Proxy_Checker
                 End SyncLock
 
             Catch ex As Exception
-                SyncLock currentFailed
+                SyncLock proxiesList
                     currentFailed += 1
                 End SyncLock
 
@@ -101,7 +101,7 @@ Namespace My_Proxy_Checker
                 request.Proxy = ProxyClient.Parse(ProxyType.HTTP, ip & ":" & port & ":" & username & ":" & password)
                 Dim responseLog As String = request.Get("https://httpbin.org/get?show_env=1").ToString()
 
-                SyncLock currentWorking
+                SyncLock proxiesList
                     ' The key omits the credentials, so the last working login for an address is
                     ' the one kept.
                     proxiesList(ip & ":" & port) = ip & ":" & port & ":" & username & ":" & password & vbCrLf
@@ -109,7 +109,7 @@ Namespace My_Proxy_Checker
                 End SyncLock
 
             Catch ex As Exception
-                SyncLock currentFailed
+                SyncLock proxiesList
                     currentFailed += 1
                 End SyncLock
 

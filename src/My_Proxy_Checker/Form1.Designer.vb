@@ -27,6 +27,7 @@ Partial Class Form1
     Friend WithEvents ProxyCount As System.Windows.Forms.Label
     Friend WithEvents CurrentProxy As System.Windows.Forms.Label
     Friend WithEvents PIP As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
 
 End Class
 End Namespace
