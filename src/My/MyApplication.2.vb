@@ -5,13 +5,13 @@ Partial Friend Class MyApplication
     Public Shared Sub SetIsSingleInstance(ByVal a As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal b As Boolean)
         ' Read when Run starts, so set it before Run; a later launch then passes its arguments to
         ' the running instance.
-        a.IsSingleInstance = b
+        DirectCast(a, MyApplication).IsSingleInstance = b
     End Sub
 
     <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
     Public Shared Sub SetEnableVisualStyles(ByVal a As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal b As Boolean)
         ' Applied only as Run starts.
-        a.EnableVisualStyles = b
+        DirectCast(a, MyApplication).EnableVisualStyles = b
     End Sub
 
     <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
@@ -23,12 +23,12 @@ Partial Friend Class MyApplication
     Public Shared Sub SetShutdownStyle(ByVal a As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal b As Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode)
         ' With AfterMainFormCloses, closing the form given to SetMainForm ends the application
         ' even while other forms stay open.
-        a.ShutdownStyle = b
+        DirectCast(a, MyApplication).ShutdownStyle = b
     End Sub
 
     <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
     Public Shared Sub SetMainForm(ByVal a As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal b As Global.System.Windows.Forms.Form)
-        a.MainForm = b
+        DirectCast(a, MyApplication).MainForm = b
     End Sub
 
 End Class

@@ -25,11 +25,11 @@ Partial Friend Class MyApplication
     Public Shared Sub SetIsSingleInstance(ByVal b As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal c As Boolean)
         ' When true, a later launch hands its command line to the running instance instead of
         ' starting a second one.
-        b.IsSingleInstance = c
+        DirectCast(b, MyApplication).IsSingleInstance = c
     End Sub
 
     Public Shared Sub SetEnableVisualStyles(ByVal b As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal c As Boolean)
-        b.EnableVisualStyles = c
+        DirectCast(b, MyApplication).EnableVisualStyles = c
     End Sub
 
     Public Shared Sub SetSaveMySettingsOnExit(ByVal b As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal c As Boolean)
@@ -37,7 +37,7 @@ Partial Friend Class MyApplication
     End Sub
 
     Public Shared Sub SetShutdownStyle(ByVal b As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal c As Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode)
-        b.ShutdownStyle = c
+        DirectCast(b, MyApplication).ShutdownStyle = c
     End Sub
 
     Public Shared Function GetForms() As Global.My.MyProject.MyForms
@@ -50,7 +50,7 @@ Partial Friend Class MyApplication
     End Function
 
     Public Shared Sub SetMainForm(ByVal b As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal c As Global.System.Windows.Forms.Form)
-        b.MainForm = c
+        DirectCast(b, MyApplication).MainForm = c
     End Sub
 End Class
 

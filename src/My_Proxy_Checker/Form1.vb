@@ -90,13 +90,13 @@ Partial Public Class Form1
 
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         Try
-            Dim myaddress As New WebClient()
-            Dim tb = myaddress.DownloadString("http://ipinfo.io/ip")
+            Using myaddress As New WebClient()
+                Dim tb = myaddress.DownloadString("http://ipinfo.io/ip")
 
 
-            PIP.Text = ": " & tb.ToString
+                PIP.Text = ": " & tb.ToString
 
-            myaddress.Dispose()
+            End Using
             ' Reached only on success; a failed lookup leaves the timer running to retry.
             Timer2.Stop()
         Catch
