@@ -24,8 +24,8 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub AcquireDevicesKeepsPrintableTextAndEscapesTheRest()
-        Assert.Equal("a b=c&d%5C%C3%A9%E2%82%AC", Form1.AcquireDevices("a b=c&d\é€"))
+    Public Sub PercentEncodeKeepsPrintableTextAndEscapesTheRest()
+        Assert.Equal("a b=c&d%5C%C3%A9%E2%82%AC", Form1.PercentEncode("a b=c&d\é€"))
     End Sub
 
     <Fact>

@@ -8,13 +8,13 @@ Namespace My_Proxy_Checker
         ''' Printable ASCII other than the backslash is copied unchanged, and everything else
         ''' becomes UTF-8 percent escapes. Empty input returns an empty string.
         ''' </summary>
-        Public Shared Function AcquireDevices(ByVal logTypeQueue As String) As String
+        Public Shared Function PercentEncode(ByVal text As String) As String
             Dim finalString As String = ""
-            For Each ch As Char In logTypeQueue
+            For Each ch As Char In text
                 If (AscW(ch) >= 32 AndAlso AscW(ch) <= 126 AndAlso ch <> "\"c) OrElse ch = "="c OrElse ch = "&"c Then
                     finalString &= ch
                 ElseIf ch = "%"c Then
-                    finalString &= "%255" & "5"
+                    finalString &= "%2555"
                 ElseIf ch = "+"c Then
                     finalString &= " "
                 ElseIf AscW(ch) < &H80 Then
@@ -62,7 +62,7 @@ Namespace My_Proxy_Checker
                 proxy = New ProxyHandler(ProxyType.HTTP, ip & ":" & port)
 
                 request.Proxy = ProxyClient.Parse(ProxyType.HTTP, ip & ":" & port)
-                Dim responseLog As String = request.Get("https://httpbin.org/get?show_env=1").ToString()
+                request.Get("https://httpbin.org/get?show_env=1").ToString()
 
                 SyncLock proxiesList
                     ' Keyed by address and port, so checking the same proxy again replaces its
@@ -99,7 +99,7 @@ Namespace My_Proxy_Checker
                 proxy = New ProxyHandler(ProxyType.HTTP, ip & ":" & port & ":" & username & ":" & password)
 
                 request.Proxy = ProxyClient.Parse(ProxyType.HTTP, ip & ":" & port & ":" & username & ":" & password)
-                Dim responseLog As String = request.Get("https://httpbin.org/get?show_env=1").ToString()
+                request.Get("https://httpbin.org/get?show_env=1").ToString()
 
                 SyncLock proxiesList
                     ' The key omits the credentials, so the last working login for an address is

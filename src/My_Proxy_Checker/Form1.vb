@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' Parent of the program folder, e.g. C:\Tool\bin gives C:\Tool.
     ''' </summary>
     Dim ApplicationPath As String = IO.Path.GetDirectoryName(My.Application.Info.DirectoryPath)
-    Dim fileVar = ApplicationPath + "\\Settings.ini"
+    Dim settingsFile = ApplicationPath + "\\Settings.ini"
     Dim SValue
     ' The working proxies, keyed by ip:port, and the counts of every check; shared by all checks.
     Friend Shared proxiesList As New Dictionary(Of String, String)
@@ -27,7 +27,7 @@ Partial Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Try
-            If IO.File.Exists(fileVar) Then
+            If IO.File.Exists(settingsFile) Then
                 ' IP lookup needs Settings.ini present and CheckBox1 unchecked.
                 If CheckBox1.Checked = False Then
                     Timer2.Start()
@@ -90,11 +90,11 @@ Partial Public Class Form1
 
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         Try
-            Using myaddress As New WebClient()
-                Dim tb = myaddress.DownloadString("http://ipinfo.io/ip")
+            Using client As New WebClient()
+                Dim address = client.DownloadString("http://ipinfo.io/ip")
 
 
-                PIP.Text = ": " & tb.ToString
+                PIP.Text = ": " & address
 
             End Using
             ' Reached only on success; a failed lookup leaves the timer running to retry.
