@@ -209,7 +209,7 @@ namespace My_Proxy_Checker.My
 
             public static global::My_Proxy_Checker.Form1 CreateForm1(global::My_Proxy_Checker.Form1 b)
             {
-                return UndefinedNetCore<global::My_Proxy_Checker.Form1>(b);
+                return CreateInstance<global::My_Proxy_Checker.Form1>(b);
             }
 
             private static ref global::My_Proxy_Checker.Form1 GetForm1Reference(object b, global::System.IntPtr c, object[] d)

@@ -1,4 +1,4 @@
-namespace getMaximumConcurrencyLevelTokenLinkedToken {
+namespace My_Proxy_Checker.My {
 
     [global::System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "11.0.0.0")]
     [global::System.ComponentModel.EditorBrowsableAttribute(global::System.ComponentModel.EditorBrowsableState.Advanced)]
@@ -36,20 +36,20 @@ namespace getMaximumConcurrencyLevelTokenLinkedToken {
         
         private static unsafe void InitializeSaveTable() {
             saveTable = new nint[1];
-            saveTable[0] = (nint)(delegate*<global::System.Configuration.ApplicationSettingsBase, void>)(&HaveMinuteEVENTACTIVITYCTRLGETSETID);
+            saveTable[0] = (nint)(delegate*<global::System.Configuration.ApplicationSettingsBase, void>)(&AutoSaveSettings);
         }
         
-        public static global::My_Proxy_Checker.LowercaseLetterIsNetFxLegacySecurityPolicy.setPercentDecimalSeparatorCancellationCallbackInfo GetApplication() => global::My_Proxy_Checker.setSelfAffectingThreadingSEPDateOrOffset.IsLetterOrDigitsetDayNames.Application;
+        public static global::My_Proxy_Checker.My.MyApplication GetApplication() => global::My_Proxy_Checker.My.MyProject.Application;
         
         public static bool GetSaveMySettingsOnExit(global::Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase application) => application.SaveMySettingsOnExit;
         
-        public static MySettings GetSettings() => global::CMSASSEMBLYDEPLOYMENTFLAGTRUSTURLPARAMETERSLeaseSink.MySettingsProperty.Settings;
+        public static MySettings GetSettings() => global::My_Proxy_Checker.My.MySettingsProperty.Settings;
         
         public static void SaveSettings(global::System.Configuration.ApplicationSettingsBase settings) => settings.Save();
         
         private static unsafe void InitializeAutoSaveTable() {
             autoSaveTable = new nint[4];
-            autoSaveTable[0] = (nint)(delegate*<global::My_Proxy_Checker.LowercaseLetterIsNetFxLegacySecurityPolicy.setPercentDecimalSeparatorCancellationCallbackInfo>)(&GetApplication);
+            autoSaveTable[0] = (nint)(delegate*<global::My_Proxy_Checker.My.MyApplication>)(&GetApplication);
             autoSaveTable[1] = (nint)(delegate*<global::Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, bool>)(&GetSaveMySettingsOnExit);
             autoSaveTable[2] = (nint)(delegate*<MySettings>)(&GetSettings);
             autoSaveTable[3] = (nint)(delegate*<global::System.Configuration.ApplicationSettingsBase, void>)(&SaveSettings);
@@ -63,7 +63,7 @@ namespace getMaximumConcurrencyLevelTokenLinkedToken {
         
         public static void EnterLock(object lockObject, ref bool lockTaken) => global::System.Threading.Monitor.Enter(lockObject, ref lockTaken);
         
-        public static global::My_Proxy_Checker.LowercaseLetterIsNetFxLegacySecurityPolicy.setPercentDecimalSeparatorCancellationCallbackInfo GetShutdownApplication() => global::My_Proxy_Checker.setSelfAffectingThreadingSEPDateOrOffset.IsLetterOrDigitsetDayNames.Application;
+        public static global::My_Proxy_Checker.My.MyApplication GetShutdownApplication() => global::My_Proxy_Checker.My.MyProject.Application;
         
         public static void AddShutdownHandler(global::Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase application, global::Microsoft.VisualBasic.ApplicationServices.ShutdownEventHandler handler) => application.Shutdown += handler;
         
@@ -73,7 +73,7 @@ namespace getMaximumConcurrencyLevelTokenLinkedToken {
     }
 }
 
-namespace CMSASSEMBLYDEPLOYMENTFLAGTRUSTURLPARAMETERSLeaseSink {
+namespace My_Proxy_Checker.My {
     
     
     [global::Microsoft.VisualBasic.CompilerServices.StandardModuleAttribute()]
@@ -84,19 +84,19 @@ namespace CMSASSEMBLYDEPLOYMENTFLAGTRUSTURLPARAMETERSLeaseSink {
         private static nint[] settingsTable;
         
         [global::System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")]
-        internal static global::getMaximumConcurrencyLevelTokenLinkedToken.MySettings Settings {
+        internal static global::My_Proxy_Checker.My.MySettings Settings {
             get {
-                return global::getMaximumConcurrencyLevelTokenLinkedToken.MySettings.Default;
+                return global::My_Proxy_Checker.My.MySettings.Default;
             }
         }
         
-        public static global::getMaximumConcurrencyLevelTokenLinkedToken.MySettings GetDefaultSettings() => global::getMaximumConcurrencyLevelTokenLinkedToken.MySettings.Default;
+        public static global::My_Proxy_Checker.My.MySettings GetDefaultSettings() => global::My_Proxy_Checker.My.MySettings.Default;
         
         static MySettingsProperty() => InitializeSettingsTable();
         
         private static unsafe void InitializeSettingsTable() {
             settingsTable = new nint[1];
-            settingsTable[0] = (nint)(delegate*<global::getMaximumConcurrencyLevelTokenLinkedToken.MySettings>)(&GetDefaultSettings);
+            settingsTable[0] = (nint)(delegate*<global::My_Proxy_Checker.My.MySettings>)(&GetDefaultSettings);
         }
     }
 }

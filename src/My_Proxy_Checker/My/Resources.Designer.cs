@@ -1,4 +1,4 @@
-namespace My_Proxy_Checker.setSelfAffectingThreadingSEPDateOrOffset {
+namespace My_Proxy_Checker.My {
     using System;
     
     

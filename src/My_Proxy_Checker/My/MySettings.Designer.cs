@@ -18,7 +18,7 @@ namespace My_Proxy_Checker.My {
         public static object CreateLockObject() => new object();
         
         public static object GetObjectValue(object a) => global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(a);
-        public static JavagetIsString GetApplication() => IReadOnlyListToIVectorViewAdapterImportant.AllCulturesRSAParameters.Application;
+        public static MyApplication GetApplication() => My.MyProject.Application;
 
         public static bool GetSaveMySettingsOnExit(global::Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase a) => a.SaveMySettingsOnExit;
 
@@ -34,7 +34,7 @@ namespace My_Proxy_Checker.My {
 
         public static void EnterLock(object a, ref bool b) => global::System.Threading.Monitor.Enter(a, ref b);
 
-        public static JavagetIsString GetApplicationForShutdown() => IReadOnlyListToIVectorViewAdapterImportant.AllCulturesRSAParameters.Application;
+        public static MyApplication GetApplicationForShutdown() => My.MyProject.Application;
 
         public static void AddShutdownHandler(global::Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase a, global::Microsoft.VisualBasic.ApplicationServices.ShutdownEventHandler b) => a.Shutdown += b;
 
