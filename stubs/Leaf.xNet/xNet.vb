@@ -1,5 +1,5 @@
 ' Stand-in for the Leaf.xNet HTTP library, which NuGet does not serve: only the members that
-' Form1.3.vb uses, handing the real work on to System.Net.HttpWebRequest through a WebProxy.
+' Form1.ProxyChecks.vb uses, handing the real work on to System.Net.HttpWebRequest through a WebProxy.
 Imports System.Net
 Imports System.Text
 
