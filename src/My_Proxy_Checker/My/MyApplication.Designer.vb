@@ -19,11 +19,11 @@ Namespace My_Proxy_Checker.My
         End Sub
 
         Public Shared Sub SetIsSingleInstance(ByVal app As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal value As Boolean)
-            app.IsSingleInstance = value
+            DirectCast(app, MyApplication).IsSingleInstance = value
         End Sub
 
         Public Shared Sub SetEnableVisualStyles(ByVal app As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal value As Boolean)
-            app.EnableVisualStyles = value
+            DirectCast(app, MyApplication).EnableVisualStyles = value
         End Sub
 
         Public Shared Sub SetSaveMySettingsOnExit(ByVal app As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal value As Boolean)
@@ -31,7 +31,7 @@ Namespace My_Proxy_Checker.My
         End Sub
 
         Public Shared Sub SetShutdownStyle(ByVal app As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal value As Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode)
-            app.ShutdownStyle = value
+            DirectCast(app, MyApplication).ShutdownStyle = value
         End Sub
 
         Public Shared Function GetForms() As Global.My_Proxy_Checker.My.MyProject.MyForms
@@ -43,7 +43,7 @@ Namespace My_Proxy_Checker.My
         End Function
 
         Public Shared Sub SetMainForm(ByVal app As Global.Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase, ByVal value As Global.System.Windows.Forms.Form)
-            app.MainForm = value
+            DirectCast(app, MyApplication).MainForm = value
         End Sub
     End Class
 End Namespace
